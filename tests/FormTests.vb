@@ -1,0 +1,61 @@
+' Runs the forms as the program joins them: Form1 and Form2 are the default instances that
+' My.Application starts, and Form3 opens from Form1's right-click menu.
+Public Class FormTests
+    ' Each test starts from nothing saved.
+    Public Sub New()
+        SaveSetting("PrireZa", "DesktopAI", "Editor", "")
+        DeleteSetting("PrireZa")
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheBalloonOnTopOfForm1WithTheSavedName()
+        SaveSetting("PrireZa", "DesktopAI", "YourName", "佐藤さん")
+        Dim main As Form = Global.DeskWorkAi2006.My.MyProject.Forms.Form1
+        main.Show()
+        Application.DoEvents()
+        Dim balloon = Global.DeskWorkAi2006.My.MyProject.Forms.Form2
+        Assert.True(balloon.Visible)
+        Assert.Equal(main.Top, balloon.Bottom)
+        Assert.Equal(main.Left, balloon.Left)
+        Assert.Contains("佐藤さん", balloon.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsAreSavedOnOKAndShownWhenReopened()
+        Using main As New Form1
+            main.Show()
+            Dim hourEnabled As Boolean
+            InSettings(main, Sub(settings)
+                                 settings.txtYobina.Text = "佐藤さん"
+                                 settings.EveryDayARM.Checked = True
+                                 hourEnabled = settings.txtHour1.Enabled And settings.txtMin1.Enabled
+                                 settings.txtHour1.Text = "25"
+                             End Sub)
+            Assert.True(hourEnabled)
+            Assert.Equal("00", GetSetting("PrireZa", "DesktopAI", "AHour1"))
+            Dim name As String = Nothing
+            InSettings(main, Sub(settings)
+                                 name = settings.txtYobina.Text
+                                 hourEnabled = settings.txtHour1.Enabled
+                             End Sub)
+            Assert.Equal("佐藤さん", name)
+            Assert.True(hourEnabled)
+        End Using
+    End Sub
+
+    ' Opens Form3 from the menu; what the dialog does runs inside it, then O K is pressed.
+    Private Shared Sub InSettings(ByVal main As Form1, ByVal use As Action(Of Form3))
+        Dim failure As Exception = Nothing
+        main.BeginInvoke(Sub()
+                             Dim settings = Application.OpenForms.OfType(Of Form3)().Single()
+                             Try
+                                 use(settings)
+                             Catch ex As Exception
+                                 failure = ex
+                             End Try
+                             settings.Command1.PerformClick()
+                         End Sub)
+        main.mnuSettings.PerformClick()
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+End Class
