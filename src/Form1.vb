@@ -14,6 +14,29 @@ Partial Friend Class Form1
         Form2.Show()
     End Sub
 
+    ' Starts a program, or opens a folder, through the system's shell. One that can't be started
+    ' is a wrong path typed in the settings: a message names it and the program goes on.
+    Private Sub Launch(ByVal program As String, ByVal argument As String)
+        Try
+            Process.Start(program, argument)
+        Catch ex As Exception
+            MsgBox(program & " を起動できませんでした。", MsgBoxStyle.Exclamation)
+        End Try
+    End Sub
+
+    Private Sub Form1_DragEnter(ByVal sender As System.Object, ByVal e As DragEventArgs) Handles MyBase.DragEnter
+        If e.Data.GetDataPresent(DataFormats.FileDrop) Then e.Effect = DragDropEffects.Copy
+    End Sub
+
+    ' Key state 4 is SHIFT: then the files open in the viewer instead of the editor.
+    Private Sub Form1_DragDrop(ByVal sender As System.Object, ByVal e As DragEventArgs) Handles MyBase.DragDrop
+        Dim program As String = GetSetting("PrireZa", "DesktopAI", "Editor", "Notepad.exe")
+        If (e.KeyState And 4) <> 0 Then program = GetSetting("PrireZa", "DesktopAI", "Viewer", "Pbrush.exe")
+        For Each file As String In CType(e.Data.GetData(DataFormats.FileDrop), String())
+            Launch(program, """" & file & """")
+        Next
+    End Sub
+
     ' A new Form3 each time, so that its Form3_Load shows what is saved.
     Private Sub mnuSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSettings.Click
         Using settings As New Form3

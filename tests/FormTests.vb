@@ -1,10 +1,13 @@
 ' Runs the forms as the program joins them: Form1 and Form2 are the default instances that
 ' My.Application starts, and Form3 opens from Form1's right-click menu.
 Public Class FormTests
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+
     ' Each test starts from nothing saved.
     Public Sub New()
         SaveSetting("PrireZa", "DesktopAI", "Editor", "")
         DeleteSetting("PrireZa")
+        Directory.CreateDirectory(folder)
     End Sub
 
     <Fact>
@@ -43,6 +46,18 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DroppedFilesOpenInTheEditorOrWithShiftInTheViewer()
+        SaveSetting("PrireZa", "DesktopAI", "Editor", Recorder("editor"))
+        SaveSetting("PrireZa", "DesktopAI", "Viewer", Recorder("viewer"))
+        Using main As New Form1
+            Drop(main, 0, "a b.txt", "c.txt")
+            Drop(main, 4, "d.png")
+        End Using
+        Assert.Equal({"a b.txt", "c.txt"}, Recorded("editor", 2).OrderBy(Function(line) line))
+        Assert.Equal({"d.png"}, Recorded("viewer", 1))
+    End Sub
+
     ' Opens Form3 from the menu; what the dialog does runs inside it, then O K is pressed.
     Private Shared Sub InSettings(ByVal main As Form1, ByVal use As Action(Of Form3))
         Dim failure As Exception = Nothing
@@ -58,4 +73,26 @@ Public Class FormTests
         main.mnuSettings.PerformClick()
         If failure IsNot Nothing Then Throw failure
     End Sub
+
+    Private Shared Sub Drop(ByVal main As Form1, ByVal keyState As Integer, ByVal ParamArray files() As String)
+        Dim e As New DragEventArgs(New DataObject(DataFormats.FileDrop, files), keyState, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {e})
+    End Sub
+
+    ' A script that adds the argument it is started with to name.out beside it.
+    Private Function Recorder(ByVal name As String) As String
+        Dim script = Path.Combine(folder, name)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & script & ".out""" & vbLf)
+        Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        Return script
+    End Function
+
+    Private Function Recorded(ByVal name As String, ByVal count As Integer) As String()
+        Dim output = Path.Combine(folder, name & ".out")
+        For tries = 1 To 100
+            If File.Exists(output) AndAlso File.ReadAllLines(output).Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return If(File.Exists(output), File.ReadAllLines(output), New String() {})
+    End Function
 End Class
