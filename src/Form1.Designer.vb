@@ -19,6 +19,9 @@ Partial Friend Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuLaunch1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLaunch2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuSettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -27,6 +30,9 @@ Partial Friend Class Form1
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.mnuLaunch1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuLaunch2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuSettings = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextMenuStrip1.SuspendLayout()
@@ -34,8 +40,20 @@ Partial Friend Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSettings, Me.mnuExit})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuLaunch1, Me.mnuLaunch2, Me.ToolStripSeparator1, Me.mnuSettings, Me.mnuExit})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        '
+        'mnuLaunch1
+        '
+        Me.mnuLaunch1.Name = "mnuLaunch1"
+        '
+        'mnuLaunch2
+        '
+        Me.mnuLaunch2.Name = "mnuLaunch2"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         '
         'mnuSettings
         '

@@ -37,6 +37,15 @@ Partial Friend Class Form1
         Next
     End Sub
 
+    Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
+        mnuLaunch1.Text = GetSetting("PrireZa", "DesktopAI", "Launcher1", "sol.exe")
+        mnuLaunch2.Text = GetSetting("PrireZa", "DesktopAI", "Launcher2", "winword.exe")
+    End Sub
+
+    Private Sub mnuLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLaunch1.Click, mnuLaunch2.Click
+        Launch(CType(sender, ToolStripItem).Text, "")
+    End Sub
+
     ' A new Form3 each time, so that its Form3_Load shows what is saved.
     Private Sub mnuSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSettings.Click
         Using settings As New Form3

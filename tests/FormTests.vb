@@ -58,6 +58,22 @@ Public Class FormTests
         Assert.Equal({"d.png"}, Recorded("viewer", 1))
     End Sub
 
+    <Fact>
+    Public Sub LauncherItemsShowTheSavedNamesAndStartThem()
+        SaveSetting("PrireZa", "DesktopAI", "Launcher1", Recorder("one"))
+        SaveSetting("PrireZa", "DesktopAI", "Launcher2", Recorder("two"))
+        Using main As New Form1
+            main.Show()
+            main.ContextMenuStrip1.Show(main, 10, 10)
+            Assert.Equal(Recorder("one"), main.mnuLaunch1.Text)
+            Assert.Equal(Recorder("two"), main.mnuLaunch2.Text)
+            main.mnuLaunch1.PerformClick()
+            main.mnuLaunch2.PerformClick()
+        End Using
+        Assert.Single(Recorded("one", 1))
+        Assert.Single(Recorded("two", 1))
+    End Sub
+
     ' Opens Form3 from the menu; what the dialog does runs inside it, then O K is pressed.
     Private Shared Sub InSettings(ByVal main As Form1, ByVal use As Action(Of Form3))
         Dim failure As Exception = Nothing
