@@ -1,4 +1,7 @@
 Partial Friend Class Form1
+    ' The last minute the every-day alarm showed, so that it shows once in its minute.
+    Private lastAlarm As String
+
     Private Sub Form1_Shown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Shown
         Say(YourName() & "、こんにちは！")
     End Sub
@@ -56,4 +59,28 @@ Partial Friend Class Form1
     Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
     End Sub
+
+    ' Ticks twice a minute so that no minute is missed.
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        CheckAlarm(Now)
+    End Sub
+
+    ' An alarm shows when it is ticked and Val of its saved hour and minute, which Form3 saves
+    ' as typed, are the time's. The once-only alarm is then saved as unticked.
+    Friend Sub CheckAlarm(ByVal time As Date)
+        Dim minute As String = time.ToString("yyyyMMddHHmm")
+        Dim everyDay As Boolean = AlarmDue("AEveryday", "AHour1", "AMin1", time) AndAlso minute <> lastAlarm
+        Dim once As Boolean = AlarmDue("AOnce", "AHour2", "AMin2", time)
+        If once Then SaveSetting("PrireZa", "DesktopAI", "AOnce", "0")
+        If everyDay Or once Then
+            lastAlarm = minute
+            Say(YourName() & "、" & time.ToString("H:mm") & " になりましたよ！")
+        End If
+    End Sub
+
+    Private Function AlarmDue(ByVal ticked As String, ByVal hour As String, ByVal minute As String, ByVal time As Date) As Boolean
+        Return GetSetting("PrireZa", "DesktopAI", ticked, "0") = "1" _
+            AndAlso Val(GetSetting("PrireZa", "DesktopAI", hour)) = time.Hour _
+            AndAlso Val(GetSetting("PrireZa", "DesktopAI", minute)) = time.Minute
+    End Function
 End Class

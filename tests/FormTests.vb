@@ -74,6 +74,42 @@ Public Class FormTests
         Assert.Single(Recorded("two", 1))
     End Sub
 
+    <Fact>
+    Public Sub EveryDayAlarmShowsWithTheNameOnceInItsMinute()
+        SaveSetting("PrireZa", "DesktopAI", "YourName", "佐藤さん")
+        SaveSetting("PrireZa", "DesktopAI", "AEveryday", "1")
+        SaveSetting("PrireZa", "DesktopAI", "AHour1", "7")
+        SaveSetting("PrireZa", "DesktopAI", "AMin1", "05")
+        Dim label = Global.DeskWorkAi2006.My.MyProject.Forms.Form2.Label1
+        Using main As New Form1
+            label.Text = ""
+            main.CheckAlarm(Today.AddHours(7).AddMinutes(6))
+            Assert.Equal("", label.Text)
+            main.CheckAlarm(Today.AddHours(7).AddMinutes(5))
+            Assert.Contains("佐藤さん", label.Text)
+            Assert.Contains("7:05", label.Text)
+            label.Text = ""
+            main.CheckAlarm(Today.AddHours(7).AddMinutes(5).AddSeconds(30))
+            Assert.Equal("", label.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OnceOnlyAlarmShowsAndIsThenUnticked()
+        SaveSetting("PrireZa", "DesktopAI", "AOnce", "1")
+        SaveSetting("PrireZa", "DesktopAI", "AHour2", "23")
+        SaveSetting("PrireZa", "DesktopAI", "AMin2", "59")
+        Dim label = Global.DeskWorkAi2006.My.MyProject.Forms.Form2.Label1
+        Using main As New Form1
+            main.CheckAlarm(Today.AddHours(23).AddMinutes(59))
+            Assert.Contains("鈴木くん", label.Text)
+            Assert.Equal("0", GetSetting("PrireZa", "DesktopAI", "AOnce"))
+            label.Text = ""
+            main.CheckAlarm(Today.AddDays(1).AddHours(23).AddMinutes(59))
+            Assert.Equal("", label.Text)
+        End Using
+    End Sub
+
     ' Opens Form3 from the menu; what the dialog does runs inside it, then O K is pressed.
     Private Shared Sub InSettings(ByVal main As Form1, ByVal use As Action(Of Form3))
         Dim failure As Exception = Nothing
