@@ -60,13 +60,14 @@ Public Class FormTests
 
     <Fact>
     Public Sub LauncherItemsShowTheSavedNamesAndStartThem()
-        SaveSetting("PrireZa", "DesktopAI", "Launcher1", Recorder("one"))
-        SaveSetting("PrireZa", "DesktopAI", "Launcher2", Recorder("two"))
+        Dim one = Recorder("one"), two = Recorder("two")
+        SaveSetting("PrireZa", "DesktopAI", "Launcher1", one)
+        SaveSetting("PrireZa", "DesktopAI", "Launcher2", two)
         Using main As New Form1
             main.Show()
             main.ContextMenuStrip1.Show(main, 10, 10)
-            Assert.Equal(Recorder("one"), main.mnuLaunch1.Text)
-            Assert.Equal(Recorder("two"), main.mnuLaunch2.Text)
+            Assert.Equal(one, main.mnuLaunch1.Text)
+            Assert.Equal(two, main.mnuLaunch2.Text)
             main.mnuLaunch1.PerformClick()
             main.mnuLaunch2.PerformClick()
         End Using
