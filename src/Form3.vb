@@ -32,9 +32,8 @@ Friend Class Form3
 
     Private Sub Form3_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         txtViewer1.Text = GetSetting("PrireZa", "DesktopAI", "Editor")
-        ' An empty Editor value means nothing was saved yet, so the other fields keep their
-        ' designer defaults.
-        If txtViewer1.Text <> "" Then
+        ' With nothing saved yet, the other fields keep their designer defaults.
+        If GetAllSettings("PrireZa", "DesktopAI") IsNot Nothing Then
             txtViewer2.Text = GetSetting("PrireZa", "DesktopAI", "Viewer")
             ' Setting CheckState raises CheckedChanged, which enables the time boxes for a checked
             ' alarm.
