@@ -27,8 +27,8 @@
 		Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
 		Me._Label3_0 = New System.Windows.Forms.Label
 		Me._Label3_1 = New System.Windows.Forms.Label
-		Me.txtViewer1 = New System.Windows.Forms.TextBox
-		Me.txtViewer2 = New System.Windows.Forms.TextBox
+		Me.txtEditor = New System.Windows.Forms.TextBox
+		Me.txtViewer = New System.Windows.Forms.TextBox
 		Me.txtLaunch2 = New System.Windows.Forms.TextBox
 		Me.txtLaunch1 = New System.Windows.Forms.TextBox
 		Me.txtYobina = New System.Windows.Forms.TextBox
@@ -84,35 +84,35 @@
 		Me._Label3_1.Text = "画像ビューアのパス名"
 		Me.ToolTip1.SetToolTip(Me._Label3_1, "SHIFTキーを押しながらファイルをドラッグしたときに使用する画像ビューワのパス名を入力してください。")
 		'
-		'txtViewer1
+		'txtEditor
 		'
-		Me.txtViewer1.AcceptsReturn = True
-		Me.txtViewer1.BackColor = System.Drawing.SystemColors.Window
-		Me.txtViewer1.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.txtViewer1.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtViewer1.Location = New System.Drawing.Point(24, 32)
-		Me.txtViewer1.MaxLength = 0
-		Me.txtViewer1.Name = "txtViewer1"
-		Me.txtViewer1.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtViewer1.Size = New System.Drawing.Size(276, 19)
-		Me.txtViewer1.TabIndex = 8
-		Me.txtViewer1.Text = "notepad.exe"
-		Me.ToolTip1.SetToolTip(Me.txtViewer1, "ファイルをドラッグしたときに使用する" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "エディタのパス名を入力してください。")
+		Me.txtEditor.AcceptsReturn = True
+		Me.txtEditor.BackColor = System.Drawing.SystemColors.Window
+		Me.txtEditor.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.txtEditor.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.txtEditor.Location = New System.Drawing.Point(24, 32)
+		Me.txtEditor.MaxLength = 0
+		Me.txtEditor.Name = "txtEditor"
+		Me.txtEditor.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.txtEditor.Size = New System.Drawing.Size(276, 19)
+		Me.txtEditor.TabIndex = 8
+		Me.txtEditor.Text = "notepad.exe"
+		Me.ToolTip1.SetToolTip(Me.txtEditor, "ファイルをドラッグしたときに使用する" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "エディタのパス名を入力してください。")
 		'
-		'txtViewer2
+		'txtViewer
 		'
-		Me.txtViewer2.AcceptsReturn = True
-		Me.txtViewer2.BackColor = System.Drawing.SystemColors.Window
-		Me.txtViewer2.Cursor = System.Windows.Forms.Cursors.IBeam
-		Me.txtViewer2.ForeColor = System.Drawing.SystemColors.WindowText
-		Me.txtViewer2.Location = New System.Drawing.Point(24, 76)
-		Me.txtViewer2.MaxLength = 0
-		Me.txtViewer2.Name = "txtViewer2"
-		Me.txtViewer2.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.txtViewer2.Size = New System.Drawing.Size(276, 19)
-		Me.txtViewer2.TabIndex = 10
-		Me.txtViewer2.Text = "Pbrush.exe"
-		Me.ToolTip1.SetToolTip(Me.txtViewer2, "SHIFTキーを押しながらファイルをドラッグしたときに使用する" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "画像ビューワのパス名を入力してください。")
+		Me.txtViewer.AcceptsReturn = True
+		Me.txtViewer.BackColor = System.Drawing.SystemColors.Window
+		Me.txtViewer.Cursor = System.Windows.Forms.Cursors.IBeam
+		Me.txtViewer.ForeColor = System.Drawing.SystemColors.WindowText
+		Me.txtViewer.Location = New System.Drawing.Point(24, 76)
+		Me.txtViewer.MaxLength = 0
+		Me.txtViewer.Name = "txtViewer"
+		Me.txtViewer.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.txtViewer.Size = New System.Drawing.Size(276, 19)
+		Me.txtViewer.TabIndex = 10
+		Me.txtViewer.Text = "Pbrush.exe"
+		Me.ToolTip1.SetToolTip(Me.txtViewer, "SHIFTキーを押しながらファイルをドラッグしたときに使用する" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "画像ビューワのパス名を入力してください。")
 		'
 		'txtLaunch2
 		'
@@ -305,8 +305,8 @@
 		'
 		'TabPage1
 		'
-		Me.TabPage1.Controls.Add(Me.txtViewer2)
-		Me.TabPage1.Controls.Add(Me.txtViewer1)
+		Me.TabPage1.Controls.Add(Me.txtViewer)
+		Me.TabPage1.Controls.Add(Me.txtEditor)
 		Me.TabPage1.Controls.Add(Me._Label3_1)
 		Me.TabPage1.Controls.Add(Me._Label3_0)
 		Me.TabPage1.Location = New System.Drawing.Point(4, 21)
@@ -441,8 +441,8 @@
 	Public WithEvents _Label4_1 As System.Windows.Forms.Label
 	Public WithEvents _Label4_0 As System.Windows.Forms.Label
 	Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-	Public WithEvents txtViewer2 As System.Windows.Forms.TextBox
-	Public WithEvents txtViewer1 As System.Windows.Forms.TextBox
+	Public WithEvents txtViewer As System.Windows.Forms.TextBox
+	Public WithEvents txtEditor As System.Windows.Forms.TextBox
 	Public WithEvents _Label3_1 As System.Windows.Forms.Label
 	Public WithEvents _Label3_0 As System.Windows.Forms.Label
 	Friend WithEvents TabControl1 As System.Windows.Forms.TabControl

@@ -15,8 +15,8 @@ Friend Class Form3
         If Val(txtMin2.Text) > 59 Then txtMin2.Text = "00"
 
         ' The range checks run first so the corrected text is what gets stored.
-        SaveSetting("PrireZa", "DesktopAI", "Editor", txtViewer1.Text)
-        SaveSetting("PrireZa", "DesktopAI", "Viewer", txtViewer2.Text)
+        SaveSetting("PrireZa", "DesktopAI", "Editor", txtEditor.Text)
+        SaveSetting("PrireZa", "DesktopAI", "Viewer", txtViewer.Text)
         ' CheckState is stored as its number, which Form3_Load turns back with CShort.
         SaveSetting("PrireZa", "DesktopAI", "AEveryday", EveryDayARM.CheckState)
         SaveSetting("PrireZa", "DesktopAI", "AHour1", txtHour1.Text)
@@ -31,10 +31,10 @@ Friend Class Form3
     End Sub
 
     Private Sub Form3_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        txtViewer1.Text = GetSetting("PrireZa", "DesktopAI", "Editor")
+        txtEditor.Text = GetSetting("PrireZa", "DesktopAI", "Editor")
         ' With nothing saved yet, the other fields keep their designer defaults.
         If GetAllSettings("PrireZa", "DesktopAI") IsNot Nothing Then
-            txtViewer2.Text = GetSetting("PrireZa", "DesktopAI", "Viewer")
+            txtViewer.Text = GetSetting("PrireZa", "DesktopAI", "Viewer")
             ' Setting CheckState raises CheckedChanged, which enables the time boxes for a checked
             ' alarm.
             EveryDayARM.CheckState = CShort(GetSetting("PrireZa", "DesktopAI", "AEveryday"))
@@ -47,7 +47,7 @@ Friend Class Form3
             txtLaunch2.Text = GetSetting("PrireZa", "DesktopAI", "Launcher2")
             txtYobina.Text = GetSetting("PrireZa", "DesktopAI", "YourName")
         Else
-            txtViewer1.Text = "Notepad.exe"
+            txtEditor.Text = "Notepad.exe"
         End If
     End Sub
 

@@ -30,7 +30,7 @@ Public Class FormTests
             Dim hourEnabled As Boolean
             InSettings(main, Sub(settings)
                                  settings.txtYobina.Text = "佐藤さん"
-                                 settings.txtViewer1.Text = ""
+                                 settings.txtEditor.Text = ""
                                  settings.EveryDayARM.Checked = True
                                  hourEnabled = settings.txtHour1.Enabled And settings.txtMin1.Enabled
                                  settings.txtHour1.Text = "25"
